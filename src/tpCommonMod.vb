@@ -1151,4 +1151,43 @@ Module tpCommonMod
 
 	End Function
 
+	''' <summary>
+	''' Reads the employee file, tpEmployee_Rec records as FilePut writes them in Binary mode, and
+	''' returns the first record whose ID matches. result is that record's number from 1, or 0 when
+	''' no record matches.
+	''' </summary>
+	Function tpGetEmpRecByID(ByVal FileName As String, ByVal ID As Integer, ByRef result As Integer) As tpEmployee_Rec
+		Dim EmpRec As tpEmployee_Rec
+		Dim RecNo As Integer = 0
+		Dim FileNo As Integer = FreeFile()
+		result = 0
+		FileOpen(FileNo, FileName, OpenMode.Binary, OpenAccess.Read, OpenShare.Shared)
+		Do While Not EOF(FileNo)
+			FileGet(FileNo, EmpRec)
+			RecNo = RecNo + 1
+			If Val(EmpRec.ID) = ID Then
+				result = RecNo
+				tpGetEmpRecByID = EmpRec
+				Exit Do
+			End If
+		Loop
+		FileClose(FileNo)
+	End Function
+
+	''' <summary>
+	''' Loads the shift tables as FilePut writes them in Binary mode: ShiftName, ShiftDayEnable,
+	''' ShiftIN, ShiftOUT, ShiftLunchIN and ShiftLunchOUT, in that order.
+	''' </summary>
+	Sub tpReadShifts(ByVal FileName As String)
+		Dim FileNo As Integer = FreeFile()
+		FileOpen(FileNo, FileName, OpenMode.Binary, OpenAccess.Read, OpenShare.Shared)
+		FileGet(FileNo, ShiftName)
+		FileGet(FileNo, ShiftDayEnable)
+		FileGet(FileNo, ShiftIN)
+		FileGet(FileNo, ShiftOUT)
+		FileGet(FileNo, ShiftLunchIN)
+		FileGet(FileNo, ShiftLunchOUT)
+		FileClose(FileNo)
+	End Sub
+
 End Module
