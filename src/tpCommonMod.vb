@@ -1157,7 +1157,7 @@ Module tpCommonMod
 	''' no record matches.
 	''' </summary>
 	Function tpGetEmpRecByID(ByVal FileName As String, ByVal ID As Integer, ByRef result As Integer) As tpEmployee_Rec
-		Dim EmpRec As tpEmployee_Rec
+		Dim EmpRec As tpEmployee_Rec = Nothing
 		Dim RecNo As Integer = 0
 		Dim FileNo As Integer = FreeFile()
 		result = 0
@@ -1167,11 +1167,11 @@ Module tpCommonMod
 			RecNo = RecNo + 1
 			If Val(EmpRec.ID) = ID Then
 				result = RecNo
-				tpGetEmpRecByID = EmpRec
 				Exit Do
 			End If
 		Loop
 		FileClose(FileNo)
+		Return If(result > 0, EmpRec, Nothing)
 	End Function
 
 	''' <summary>

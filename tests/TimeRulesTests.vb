@@ -81,19 +81,15 @@ Public Class TimeRulesTests
 
     <Fact>
     Public Sub CheckTransFailsAtEachBrokenRule()
-        Dim valid As tpTransaction_Rec = Punch("12", ">", "08:00")
-        Assert.True(tpCheckTrans(valid))
-        Dim starWithoutTime As tpTransaction_Rec = Punch("12", "*", "")
-        Assert.True(tpCheckTrans(starWithoutTime))
-        Dim broken() As tpTransaction_Rec = {Punch("12", ">", "25:99"), Punch("A1", ">", "08:00"), Punch("12", "X", "08:00")}
-        For Each trans As tpTransaction_Rec In broken
-            Assert.False(tpCheckTrans(trans))
+        Assert.True(tpCheckTrans(Punch("12", ">", "08:00")))
+        Assert.True(tpCheckTrans(Punch("12", "*", "")))
+        Dim badDate As tpTransaction_Rec = Punch("12", ">", "08:00")
+        badDate.DateStr = "13/45/26"
+        Dim badType As tpTransaction_Rec = Punch("12", ">", "08:00")
+        badType.Type = "AB"
+        For Each broken As tpTransaction_Rec In {badDate, Punch("12", ">", "25:99"), Punch("A1", ">", "08:00"), Punch("12", "X", "08:00"), badType}
+            Assert.False(tpCheckTrans(broken))
         Next
-        valid.DateStr = "13/45/26"
-        Assert.False(tpCheckTrans(valid))
-        valid = Punch("12", ">", "08:00")
-        valid.Type = "AB"
-        Assert.False(tpCheckTrans(valid))
     End Sub
 
     <Fact>
