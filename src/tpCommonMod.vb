@@ -77,10 +77,10 @@ Module tpCommonMod
         VacationX
         Sick
         SickX
-        HolidayAuto
         HolidayManual
-        CompTimeAuto
+        HolidayAuto
         CompTimeManual
+        CompTimeAuto
         Unexecused
         Other
         None1
@@ -943,9 +943,9 @@ Module tpCommonMod
 			lunchDate = DateString
 
 			' When the shift-end clock time is earlier than lunch-out, lunch is placed on the
-			' following calendar day.
+			' previous calendar day.
 			If DateDiff("n", ShiftLunchOUT(Shft * 7 + DayOfWeek), ShiftOUT(Shft * 7 + DayOfWeek)) < 0 Then
-				lunchDate = DateAdd("d", 1, lunchDate)
+				lunchDate = DateAdd("d", -1, lunchDate)
 			End If
 
 			tpAfterlunchTime = lunchDate & " " & ShiftLunchOUT(Shft * 7 + DayOfWeek)
@@ -1030,6 +1030,7 @@ Module tpCommonMod
 			tpDataPath.Root9 = CStr(Key.GetValue("9", ""))
 
 			If tpDataPath.Root = "" Then
+				Key.Close()
 
 				tpDataPath.Database = ""
 				tpDataPath.Drive = ""
@@ -1047,7 +1048,7 @@ Module tpCommonMod
 
 				Call WNetGetConnection(tpDataPath.Drive, UNCPath, UNCPathSize)
 
-				UNCPath = Trim(UNCPath)
+				UNCPath = TrimNull(UNCPath)
 				UNCPath = TPTrimNull(UNCPath)
 
 				tpDataPath.UNC = UNCPath
@@ -1096,6 +1097,7 @@ Module tpCommonMod
 		If Key Is Nothing = False Then
 			'save registry
 			Key.SetValue("Data Path", CType(newDataPath, String))
+			tpSetDataPath = True
 
 		Else
 			MessageBox.Show("Error retrieving the data path.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -1112,7 +1114,7 @@ Module tpCommonMod
         Dim AssemblyName As System.Reflection.AssemblyName
         AssemblyName = System.Reflection.Assembly.GetExecutingAssembly.GetName
         GetApplicationVersion = CStr(AssemblyName.Version.Major) & "." & _
-            CStr(AssemblyName.Version.Minor) & CStr(AssemblyName.Version.Revision)
+            CStr(AssemblyName.Version.Minor) & "." & CStr(AssemblyName.Version.Build) & "." & CStr(AssemblyName.Version.Revision)
     End Function
 
     ''' <summary>

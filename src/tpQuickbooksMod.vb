@@ -65,6 +65,7 @@ Module tpQuickbooksMod
             MsgBox("This file does not contain any employees." & ControlChars.CrLf & ControlChars.CrLf & _
                    "Check to make sure that you have selected the correct file and try again.", vbExclamation) : Return False
         End If
+        ReDim tpQBList(2000)
         Dim tpIdx As Integer = 0
         ' Fields: 1 full name, 5 first, 6 middle initial, 7 last. The final line is never read as
         ' an employee.
@@ -92,7 +93,8 @@ Module tpQuickbooksMod
         End If
         Cursor.Current = Cursors.WaitCursor
         Dim tpIdx As Integer = 0, tpNameIdx As Integer = 0
-        If Read_QuickBooks_Import_File(tpQB_Def.ImportPath) = True Then
+        tpSyncNames = Read_QuickBooks_Import_File(tpQB_Def.ImportPath)
+        If tpSyncNames = True Then
             ' Stops at the first slot with no FullName.
             Do While tpQBList(tpIdx).FullName IsNot Nothing
                 ' Looks up the profile by company, last name, initial and first name. The first
@@ -119,6 +121,6 @@ Module tpQuickbooksMod
             tpQBNames(tpIdx) = ""
         Next
         Cursor.Current = Cursors.Default
-        Return True
+        Return tpSyncNames
     End Function
 End Module

@@ -20,7 +20,7 @@ Public Class DataPathAndHelperTests
     <Fact>
     Public Sub SetDataPathWritesTheMachineKey()
         Registry.LocalMachine.CreateSubKey(MachineKey).Close()
-        tpSetDataPath("F:\Data\")
+        Assert.True(tpSetDataPath("F:\Data\"))
         Using key As RegistryKey = Registry.LocalMachine.OpenSubKey(MachineKey)
             Assert.Equal("F:\Data\", key.GetValue("Data Path"))
         End Using
@@ -50,7 +50,7 @@ Public Class DataPathAndHelperTests
 
     <Fact>
     Public Sub ApplicationVersionAndASingleInstance()
-        Assert.Equal("1.00", GetApplicationVersion())
+        Assert.Equal("1.0.0.0", GetApplicationVersion())
         Assert.Equal(0, MessageBoxesShownBy(AddressOf CheckForExistingInstance))
     End Sub
 End Class

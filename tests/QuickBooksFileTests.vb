@@ -35,10 +35,12 @@ Public Class QuickBooksFileTests
         tpQB_Def.ImportPath = WriteFile(TimerFile)
         tpptrCompany = 1
         tpQBNames(1) = "left from an earlier sync"
+        tpQBList(2).FullName = "Left, From An Earlier Sync"
         Assert.True(tpSyncNames())
         Assert.Equal({"J Smith", "1", "10"}, {tpQBList(0).MatchingProfile, CStr(tpQBList(0).tpPersonIdx), CStr(tpQBList(0).tpProfileIdx)})
         Assert.Equal({"", "0", "0"}, {tpQBList(1).MatchingProfile, CStr(tpQBList(1).tpPersonIdx), CStr(tpQBList(1).tpProfileIdx)})
         Assert.Equal({"John Q Smith", ""}, {tpQBNames(0), tpQBNames(1)})
+        Assert.Null(tpQBList(2).FullName)
     End Sub
 
     <Fact>

@@ -6,7 +6,8 @@ Public Class TimeRulesTests
 
     ' The data folder of the on-time and snap-to rules: employees 1 (snap-to on) and 2 in the
     ' employee file, and Shift.int with shift 1 on Monday to Friday, IN 08:00, OUT 17:00, lunch
-    ' OUT and IN at 12:00, both as FilePut writes them.
+    ' OUT and IN at 12:00, and night shift 2, IN 18:00, lunch OUT 23:00, OUT 03:00, both as
+    ' FilePut writes them.
     Private Function WriteEmployeeAndShiftFiles() As String
         tpDataPath.Root = NewFolder()
         Dim employees As String = tpDataPath.Root & "Employee.dat"
@@ -17,6 +18,7 @@ Public Class TimeRulesTests
         Dim names(100) As String, dayEnable(700) As Boolean, ins(700), outs(700), lunchIns(700), lunchOuts(700) As String
         For day As Integer = 7 To 11
             dayEnable(day) = True : ins(day) = "08:00" : outs(day) = "17:00" : lunchIns(day) = "12:00" : lunchOuts(day) = "12:00"
+            dayEnable(day + 7) = True : ins(day + 7) = "18:00" : outs(day + 7) = "03:00" : lunchIns(day + 7) = "23:30" : lunchOuts(day + 7) = "23:00"
         Next
         FileOpen(1, tpDataPath.Root & "Shift.int", OpenMode.Binary)
         FilePut(1, names) : FilePut(1, dayEnable) : FilePut(1, ins) : FilePut(1, outs) : FilePut(1, lunchIns) : FilePut(1, lunchOuts)
@@ -39,6 +41,10 @@ Public Class TimeRulesTests
         Assert.Equal({"0", "1", "2", "3", "5"}, {OnTime(employees, "1", ">", "08:02"), OnTime(employees, "1", ">", "07:30"),
             OnTime(employees, "2", ">", "08:30"), OnTime(employees, "1", "<", "16:00"), OnTime(employees, "1", ">", "03:00")})
         Assert.Equal("X", OnTime(employees, "7", ">", "08:02"))
+        Dim nightOut As tpTransaction_Rec = Punch("1", "<", "02:30")
+        nightOut.Shift = "2"
+        tpResolveOnTime(nightOut, employees)
+        Assert.Equal("3", nightOut.OnTime)
         tpOnTime = New tpOnTime_Rec()
         Assert.Equal("0", OnTime(employees, "1", ">", "07:30"))
     End Sub
