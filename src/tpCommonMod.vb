@@ -305,7 +305,6 @@ Module tpCommonMod
 	Function HexString(ByVal S1 As String) As String
 		Dim Idx As Object
 		Dim Char_Hold As String
-		Dim StrHold As String
 		HexString = ""
 		For Idx = 0 To Len(S1) - 1
 			HexString = HexString & "["
@@ -340,7 +339,7 @@ Module tpCommonMod
 				DateStr = Format(DateAdd("d", 1, DateStr), "MM/dd/yyyy ")
 			End If
 		End If
-		tpRoundBack = CDate(DateStr & Hours.ToString().PadLeft(2, Microsoft.VisualBasic.ChrW(48)) & ":" & Minutes.ToString().PadLeft(2, Microsoft.VisualBasic.ChrW(48)))
+		tpRoundBack = CDate(DateStr & Hours.ToString().PadLeft(2, "0"c) & ":" & Minutes.ToString().PadLeft(2, "0"c))
 
 	End Function
 	'Round Forward to nearest period
@@ -374,7 +373,7 @@ Module tpCommonMod
 				DateStr = Format(DateAdd("d", 1, DateStr), "MM/dd/yyyy ")
 			End If
 		End If
-		tpRoundForward = CDate(DateStr & Hours.ToString().PadLeft(2, Microsoft.VisualBasic.ChrW(48)) & ":" & Minutes.ToString().PadLeft(2, Microsoft.VisualBasic.ChrW(48)))
+		tpRoundForward = CDate(DateStr & Hours.ToString().PadLeft(2, "0"c) & ":" & Minutes.ToString().PadLeft(2, "0"c))
 
 	End Function
 
@@ -438,7 +437,7 @@ Module tpCommonMod
 				End If
 				' The rebuilt string is month-first, so CDate must run under a culture that parses
 				' MM/dd/yyyy.
-				tpRound = CDate(DateStr & Hours.ToString().PadLeft(2, Microsoft.VisualBasic.ChrW(48)) & ":" & Minutes.ToString().PadLeft(2, Microsoft.VisualBasic.ChrW(48)))
+				tpRound = CDate(DateStr & Hours.ToString().PadLeft(2, "0"c) & ":" & Minutes.ToString().PadLeft(2, "0"c))
 
 			Case 4 '  Round In-Away, Out-Towards
 				If InOut = ">" Then
@@ -491,7 +490,6 @@ Module tpCommonMod
 		Dim DateB As Object
 		Dim Shft As Object
 		Dim TransT As Object
-		Dim DStr As Object
 
 		tpGetEmpRecByID(FileName, CInt(Trans.ID), result)
 
@@ -550,10 +548,8 @@ Module tpCommonMod
 	Sub tpResolveSnapTo(ByRef Trans As tpTransaction_Rec, ByVal FileName As String)
 
 		Dim result As Object
-		Dim Fname As String
-		Fname = FileName
 		Dim EmpRec As tpEmployee_Rec
-		EmpRec = tpGetEmpRecByID(Fname, CInt(Trans.ID), result)
+		EmpRec = tpGetEmpRecByID(FileName, CInt(Trans.ID), result)
 		If result > 0 Then
 			Dim upDateBefore As Object
 			Dim upDateAfter As Object
@@ -846,9 +842,7 @@ Module tpCommonMod
 	Function tpGetOnTimeINStatus(ByVal Shft As Integer, ByVal TransT As Date, ByVal DateStr As Date) As Integer
 		Dim DayOfWeek As Object
 		Dim tpBeforeTime As Object
-		Dim tpAfterTime As Object
 		Dim tpAfterlunchTime As Object
-		Dim tpBeforelunchTime As Object
 		Dim lunchDate As Object
 		Dim DateString As Object
 		DayOfWeek = tpGetWeekDayValue(DateStr)
@@ -927,9 +921,7 @@ Module tpCommonMod
 	Function tpGetOnTimeOUTStatus(ByVal Shft As Integer, ByVal TransT As Date, ByVal DateStr As Date) As Integer
 		Dim DayOfWeek As Object
 		Dim tpBeforeTime As Object
-		Dim tpAfterTime As Object
 		Dim tpAfterlunchTime As Object
-		Dim tpBeforelunchTime As Object
 		Dim lunchDate As Object
 		Dim DateString As Object
 		DayOfWeek = tpGetWeekDayValue(DateStr)
@@ -1096,7 +1088,7 @@ Module tpCommonMod
 
 		If Key Is Nothing = False Then
 			'save registry
-			Key.SetValue("Data Path", CType(newDataPath, String))
+			Key.SetValue("Data Path", newDataPath)
 			tpSetDataPath = True
 
 		Else
