@@ -515,23 +515,23 @@ Module tpCommonMod
 
 			If Trans.Status = ">" Then
 				Trans.OnTime = tpGetOnTimeINStatus(Shft, TransT, CDate(Trans.DateStr))
-				If Trans.OnTime = 9 Then
+				If Trans.OnTime = TP_UNKNOWN Then
 					Trans.OnTime = tpGetOnTimeINStatus(Shft, TransT, CDate(DateF))
-					If Trans.OnTime = 9 Then
+					If Trans.OnTime = TP_UNKNOWN Then
 						Trans.OnTime = tpGetOnTimeINStatus(Shft, TransT, CDate(DateB))
-						If Trans.OnTime = 9 Then
-							Trans.OnTime = 5
+						If Trans.OnTime = TP_UNKNOWN Then
+							Trans.OnTime = TP_UnSCHEDULED
 						End If
 					End If
 				End If
 			Else
 				Trans.OnTime = tpGetOnTimeOUTStatus(Shft, TransT, CDate(Trans.DateStr))
-				If Trans.OnTime = 9 Then
+				If Trans.OnTime = TP_UNKNOWN Then
 					Trans.OnTime = tpGetOnTimeOUTStatus(Shft, TransT, CDate(DateF))
-					If Trans.OnTime = 9 Then
+					If Trans.OnTime = TP_UNKNOWN Then
 						Trans.OnTime = tpGetOnTimeOUTStatus(Shft, TransT, CDate(DateB))
-						If Trans.OnTime = 9 Then
-							Trans.OnTime = 5
+						If Trans.OnTime = TP_UNKNOWN Then
+							Trans.OnTime = TP_UnSCHEDULED
 						End If
 					End If
 				End If
@@ -562,7 +562,7 @@ Module tpCommonMod
 			Dim DayOfWeek As Object
 			Dim Shft As Object
 			Dim TransT As Object
-			Trans.Snap_To = 0
+			Trans.Snap_To = TP_SNAP_NoSnap
 
 			If EmpRec.Snap_To Then
 				DayOfWeek = tpGetWeekDayValue(Trans.DateStr)
@@ -587,7 +587,7 @@ Module tpCommonMod
 							' no more than InBeforeTime minutes early. With IN 08:00 and 10
 							' minutes, 07:50 through 07:59 snap, but 08:00 does not.
 							If DateDiff("n", TransT, DateTimeShift) > 0 And DateDiff("n", upDateBefore, TransT) >= 0 Then
-								Trans.Snap_To = 1
+								Trans.Snap_To = TP_SNAP_InBefore
 							End If
 						End If
 
@@ -599,7 +599,7 @@ Module tpCommonMod
 							upDateBefore = DateAdd("n", -Val(tpSnapTo.InBeforeTime), DateF & " " & ShiftIN(Shft * 7 + DayOfWeekF))
 
 							If DateDiff("n", TransT, DateTimeShift) > 0 And DateDiff("n", upDateBefore, TransT) >= 0 Then
-								Trans.Snap_To = 1
+								Trans.Snap_To = TP_SNAP_InBefore
 							End If
 
 						End If
@@ -615,7 +615,7 @@ Module tpCommonMod
 							' After-window: the punch is strictly after the scheduled time and at
 							' most InAfterTime minutes late, inclusive.
 							If DateDiff("n", DateTimeShift, TransT) > 0 And DateDiff("n", TransT, upDateAfter) >= 0 Then
-								Trans.Snap_To = 2
+								Trans.Snap_To = TP_SNAP_InAfter
 							End If
 						End If
 
@@ -627,7 +627,7 @@ Module tpCommonMod
 						If ShiftDayEnable(Shft * 7 + DayOfWeekB) Then
 							upDateAfter = DateAdd("n", Val(tpSnapTo.InAfterTime), (DateB & " " & ShiftIN(Shft * 7 + DayOfWeekB)))
 							If DateDiff("n", DateTimeShift, TransT) > 0 And DateDiff("n", TransT, upDateAfter) >= 0 Then
-								Trans.Snap_To = 2
+								Trans.Snap_To = TP_SNAP_InAfter
 							End If
 						End If
 					End If
@@ -643,7 +643,7 @@ Module tpCommonMod
 						If ShiftDayEnable(Shft * 7 + DayOfWeek) Then
 							upDateBefore = DateAdd("n", -Val(tpSnapTo.LunchInBeforeTime), DateTimeShift)
 							If DateDiff("n", TransT, DateTimeShift) > 0 And DateDiff("n", upDateBefore, TransT) >= 0 Then
-								Trans.Snap_To = 5
+								Trans.Snap_To = TP_SNAP_InLunchBefore
 							End If
 						End If
 
@@ -660,7 +660,7 @@ Module tpCommonMod
 						If ShiftDayEnable(Shft * 7 + DayOfWeekF) Then
 							upDateBefore = DateAdd("n", -Val(tpSnapTo.LunchInBeforeTime), DateTimeShift)
 							If DateDiff("n", TransT, DateTimeShift) > 0 And DateDiff("n", upDateBefore, TransT) >= 0 Then
-								Trans.Snap_To = 5
+								Trans.Snap_To = TP_SNAP_InLunchBefore
 							End If
 						End If
 					End If
@@ -679,7 +679,7 @@ Module tpCommonMod
 						If ShiftDayEnable(Shft * 7 + DayOfWeek) Then
 							upDateAfter = DateAdd("n", Val(tpSnapTo.LunchInAfterTime), DateTimeShift)
 							If DateDiff("n", DateTimeShift, TransT) > 0 And DateDiff("n", TransT, upDateAfter) >= 0 Then
-								Trans.Snap_To = 6
+								Trans.Snap_To = TP_SNAP_InLunchAfter
 							End If
 						End If
 
@@ -693,7 +693,7 @@ Module tpCommonMod
 						If ShiftDayEnable(Shft * 7 + DayOfWeekB) Then
 							upDateAfter = DateAdd("n", Val(tpSnapTo.LunchInAfterTime), DateTimeShift)
 							If DateDiff("n", DateTimeShift, TransT) > 0 And DateDiff("n", TransT, upDateAfter) >= 0 Then
-								Trans.Snap_To = 6
+								Trans.Snap_To = TP_SNAP_InLunchAfter
 							End If
 						End If
 
@@ -714,7 +714,7 @@ Module tpCommonMod
 						If ShiftDayEnable(Shft * 7 + DayOfWeek) Then
 							upDateBefore = DateAdd("n", -Val(tpSnapTo.OutBeforeTime), DateTimeShift)
 							If DateDiff("n", TransT, DateTimeShift) > 0 And DateDiff("n", upDateBefore, TransT) >= 0 Then
-								Trans.Snap_To = 3
+								Trans.Snap_To = TP_SNAP_OutBefore
 							End If
 						End If
 
@@ -729,7 +729,7 @@ Module tpCommonMod
 						If ShiftDayEnable(Shft * 7 + DayOfWeekF) Then
 							upDateBefore = DateAdd("n", -Val(tpSnapTo.OutBeforeTime), DateTimeShift)
 							If DateDiff("n", TransT, DateTimeShift) > 0 And DateDiff("n", upDateBefore, TransT) >= 0 Then
-								Trans.Snap_To = 3
+								Trans.Snap_To = TP_SNAP_OutBefore
 							End If
 						End If
 
@@ -747,7 +747,7 @@ Module tpCommonMod
 						If ShiftDayEnable(Shft * 7 + DayOfWeek) Then
 							upDateAfter = DateAdd("n", Val(tpSnapTo.OutAfterTime), DateTimeShift)
 							If DateDiff("n", DateTimeShift, TransT) > 0 And DateDiff("n", TransT, upDateAfter) >= 0 Then
-								Trans.Snap_To = 4
+								Trans.Snap_To = TP_SNAP_OutAfter
 							End If
 						End If
 
@@ -761,7 +761,7 @@ Module tpCommonMod
 						If ShiftDayEnable(Shft * 7 + DayOfWeekB) Then
 							upDateAfter = DateAdd("n", Val(tpSnapTo.OutAfterTime), DateTimeShift)
 							If DateDiff("n", DateTimeShift, TransT) > 0 And DateDiff("n", TransT, upDateAfter) >= 0 Then
-								Trans.Snap_To = 4
+								Trans.Snap_To = TP_SNAP_OutAfter
 							End If
 						End If
 					End If
@@ -777,7 +777,7 @@ Module tpCommonMod
 						If ShiftDayEnable(Shft * 7 + DayOfWeek) Then
 							upDateBefore = DateAdd("n", -Val(tpSnapTo.LunchOutBeforeTime), DateTimeShift)
 							If DateDiff("n", TransT, DateTimeShift) > 0 And DateDiff("n", upDateBefore, TransT) >= 0 Then
-								Trans.Snap_To = 7
+								Trans.Snap_To = TP_SNAP_OutLunchBefore
 							End If
 						End If
 
@@ -791,7 +791,7 @@ Module tpCommonMod
 						If ShiftDayEnable(Shft * 7 + DayOfWeekF) Then
 							upDateBefore = DateAdd("n", -Val(tpSnapTo.LunchOutBeforeTime), DateTimeShift)
 							If DateDiff("n", TransT, DateTimeShift) > 0 And DateDiff("n", upDateBefore, TransT) >= 0 Then
-								Trans.Snap_To = 7
+								Trans.Snap_To = TP_SNAP_OutLunchBefore
 							End If
 						End If
 
@@ -808,7 +808,7 @@ Module tpCommonMod
 						If ShiftDayEnable(Shft * 7 + DayOfWeek) Then
 							upDateAfter = DateAdd("n", Val(tpSnapTo.LunchOutAfterTime), DateTimeShift)
 							If DateDiff("n", DateTimeShift, TransT) > 0 And DateDiff("n", TransT, upDateAfter) >= 0 Then
-								Trans.Snap_To = 8
+								Trans.Snap_To = TP_SNAP_OutLunchAfter
 							End If
 						End If
 
@@ -822,7 +822,7 @@ Module tpCommonMod
 						If ShiftDayEnable(Shft * 7 + DayOfWeekB) Then
 							upDateAfter = DateAdd("n", Val(tpSnapTo.LunchOutAfterTime), DateTimeShift)
 							If DateDiff("n", DateTimeShift, TransT) > 0 And DateDiff("n", TransT, upDateAfter) >= 0 Then
-								Trans.Snap_To = 8
+								Trans.Snap_To = TP_SNAP_OutLunchAfter
 							End If
 
 						End If
@@ -847,7 +847,7 @@ Module tpCommonMod
 		Dim DateString As Object
 		DayOfWeek = tpGetWeekDayValue(DateStr)
 		DateString = Format(DateStr, "MM/dd/yy")
-		tpGetOnTimeINStatus = 9
+		tpGetOnTimeINStatus = TP_UNKNOWN
 
 		If ShiftDayEnable(Shft * 7 + DayOfWeek) Then
 
@@ -864,7 +864,7 @@ Module tpCommonMod
 			tpAfterlunchTime = lunchDate & " " & ShiftLunchIN(Shft * 7 + DayOfWeek)
 
 			'Only process further if in-early or in-late (late binding) is checked in
-			If (tpOnTime.InEarly = False And tpOnTime.InLate = False) Then Return 0
+			If (tpOnTime.InEarly = False And tpOnTime.InLate = False) Then Return TP_ONTIME
 
 			'Calculate half way between scheduled start and start of lunch and use that
 			'time to adjust the scheduled start time based on in-early or in-late
@@ -884,28 +884,28 @@ Module tpCommonMod
 			'adjust the scheduled times with the in-early and in-late
 			'if within this range, return ontime
 			If DateDiff("n", tpbf1, TransT) >= 0 And DateDiff("n", TransT, tpaf1) > 0 Then
-				Return 0
+				Return TP_ONTIME
 			ElseIf DateDiff("n", tpbf2, TransT) >= 0 And DateDiff("n", TransT, tpaf2) > 0 Then
-				Return 0
+				Return TP_ONTIME
 			ElseIf DateDiff("n", tphi, TransT) >= 0 And DateDiff("n", TransT, tplo1) > 0 Then
 				'not ontime; check on in-early and in-late
 				If tpOnTime.InEarly Then
 					If DateDiff("n", tphi, TransT) >= 0 And DateDiff("n", TransT, tpbf1) > 0 Then
-						Return 1  'early
+						Return TP_InEARLY
 					ElseIf DateDiff("n", tplo, TransT) >= 0 And DateDiff("n", TransT, tpbf2) > 0 Then
-						Return 1  'early
+						Return TP_InEARLY
 					End If
 				End If
 				If tpOnTime.InLate Then
 					If DateDiff("n", tpaf1, TransT) > 0 And DateDiff("n", TransT, tplo) > 0 Then
-						Return 2  'late
+						Return TP_InLATE
 					ElseIf DateDiff("n", tpaf2, TransT) > 0 And DateDiff("n", TransT, tplo1) > 0 Then
-						Return 2  'late
+						Return TP_InLATE
 					End If
 				End If
 				' A punch inside tphi to tplo1 that matches no early or late range, e.g. exactly
 				' at a late limit, counts as on time.
-				Return 0
+				Return TP_ONTIME
 			End If
 
 
@@ -926,7 +926,7 @@ Module tpCommonMod
 		Dim DateString As Object
 		DayOfWeek = tpGetWeekDayValue(DateStr)
 		DateString = Format(DateStr, "MM/dd/yy")
-		tpGetOnTimeOUTStatus = 9
+		tpGetOnTimeOUTStatus = TP_UNKNOWN
 
 		' Index is shift * 7 + weekday with Monday as 0, e.g. shift 2 on Wednesday reads slot 16.
 		If ShiftDayEnable(Shft * 7 + DayOfWeek) Then
@@ -943,7 +943,7 @@ Module tpCommonMod
 			tpAfterlunchTime = lunchDate & " " & ShiftLunchOUT(Shft * 7 + DayOfWeek)
 
 			'Only process further if in-early or in-late (late binding) is checked in
-			If (tpOnTime.OutEarly = False And tpOnTime.OutLate = False) Then Return 0
+			If (tpOnTime.OutEarly = False And tpOnTime.OutLate = False) Then Return TP_ONTIME
 
 			'Calculate half way between scheduled start and start of lunch and use that
 			'time to adjust the scheduled start time based on out-early or out-late
@@ -963,28 +963,28 @@ Module tpCommonMod
 			'adjust the scheduled times with the out-early and out-late
 			'if within this range, return ontime
 			If DateDiff("n", tpbf1, TransT) >= 0 And DateDiff("n", TransT, tpaf1) > 0 Then
-				Return 0
+				Return TP_ONTIME
 			ElseIf DateDiff("n", tpbf2, TransT) >= 0 And DateDiff("n", TransT, tpaf2) >= 0 Then
-				Return 0
+				Return TP_ONTIME
 			ElseIf DateDiff("n", tplo1, TransT) >= 0 And DateDiff("n", TransT, tphi) > 0 Then
 				'not ontime; check on out-early and out-late
 				If tpOnTime.OutEarly Then
 					If DateDiff("n", tplo1, TransT) >= 0 And DateDiff("n", TransT, tpbf2) > 0 Then
-						Return 3  'early
+						Return TP_OutEARLY
 					ElseIf DateDiff("n", tplo, TransT) >= 0 And DateDiff("n", TransT, tpbf1) > 0 Then
-						Return 3  'early
+						Return TP_OutEARLY
 					End If
 				End If
 				If tpOnTime.OutLate Then
 					If DateDiff("n", tpaf2, TransT) > 0 And DateDiff("n", TransT, tplo) > 0 Then
-						Return 4  'late
+						Return TP_OutLATE
 					ElseIf DateDiff("n", tpaf1, TransT) > 0 And DateDiff("n", TransT, tphi) > 0 Then
-						Return 4  'late
+						Return TP_OutLATE
 					End If
 				End If
 				' A punch inside the outer window that matches no early or late range, such as one
 				' exactly at a late limit, counts as on time.
-				Return 0
+				Return TP_ONTIME
 			End If
 
 		End If
