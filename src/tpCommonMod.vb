@@ -81,7 +81,7 @@ Module tpCommonMod
         HolidayAuto
         CompTimeManual
         CompTimeAuto
-        Unexecused
+        Unexcused
         Other
         None1
         None2
